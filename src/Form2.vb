@@ -1,0 +1,113 @@
+Public Class Form2
+
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TimbroTableAdapter.Fill(Me.DatabaseDataSet.Timbro)
+        MDIParent1.ToolStripStatusLabel.Text = "Stampa copia di ricevuta" 'cambia nome etichetta
+
+        'prendo i dati da form storico per formattare gli elementi della ricevuta
+
+        TextBox1.Text = FormStorico.CoTextBox.Text
+        TextBox2.Text = FormStorico.ChirTextBox.Text
+        TextBox3.Text = FormStorico.SpecTextBox.Text
+        TextBox4.Text = FormStorico.IndirTextBox.Text
+        TextBox5.Text = FormStorico.CfTextBox.Text
+        TextBox6.Text = FormStorico.NTextBox.Text
+        TextBox7.Text = FormStorico.DataTextBox.Text
+        TextBox8.Text = FormStorico.CognomeTextBox.Text
+        TextBox9.Text = FormStorico.NomeTextBox.Text
+        TextBox10.Text = FormStorico.ViaTextBox.Text
+        TextBox11.Text = FormStorico.NumTextBox.Text
+        TextBox12.Text = FormStorico.LocalitaTextBox.Text
+        TextBox13.Text = FormStorico.ProvTextBox.Text
+        TextBox14.Text = FormStorico.CodFiscTextBox.Text
+        TextBox16.Text = FormStorico.TipoTextBox.Text
+        TextBox15.Text = FormStorico.CostoTextBox.Text
+        TextBox17.Text = FormStorico.RitenTextBox.Text
+        TextBox18.Text = FormStorico.TotaleTextBox.Text
+        TextBox19.Text = FormStorico.IvaTextBox.Text
+        TextBox20.Text = FormStorico.PagatoTextBox.Text
+
+        Dim firma As String
+        firma = FormStorico.FirmaTextBox.Text
+
+        ' Throws if the stored signature path is empty, missing or not an image, and the form does
+        ' not load. The file stays open while the image is in use.
+        PictureBox1.Image = Bitmap.FromFile(firma)
+
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        ' Hidden so the button does not appear in the printed client area. It is shown again only
+        ' when printing fails.
+        Button1.Visible = False 'rendo invisibile il pulsante prima di stamparlo
+
+        Dim spazioaltodx As Single
+        Dim spazioaltosx As Single
+        Dim spazioaltosopra As Single
+
+        'conversione radiazzioni
+        Dim spazio2 As Single
+        ' Text converts to Single with the current culture; empty or non-numeric text throws here,
+        ' before the Try.
+        spazio2 = SopraTextBox.Text
+
+        Dim spazio3 As Single
+        spazio3 = SinistraTextBox.Text
+
+        Dim spazio1 As Single
+        spazio1 = DestraTextBox.Text
+
+        'conversione pollici
+        spazioaltosopra = spazio2 * 3.937
+
+        spazioaltosx = spazio3 * 3.937
+
+        spazioaltodx = spazio1 * 3.937
+
+        'invio alla stampante i valori corretti
+        Try
+            ' Any failure in this block is reported as an unselected printer.
+            PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
+
+            ' Margins are whole hundredths of an inch. For example, 10 mm × 3.937 = 39.37, which
+            ' is stored as 39.
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = spazioaltosopra
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = spazioaltosx
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = spazioaltodx
+
+            'rendendoli invisibili perchè non verranno stampati
+            SopraTextBox.Visible = False
+            SinistraTextBox.Visible = False
+            DestraTextBox.Visible = False
+            PrinterTextBox.Visible = False
+
+            'stampa
+            PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
+        Catch ex As Exception
+            MsgBox("La stampante non è stata selezionata")
+            Button1.Visible = True
+            Exit Sub
+        End Try
+
+
+        'elementi che non vengono stampati
+        Label14.Visible = False
+        Label15.Visible = False
+        LineShape7.Visible = False
+        LineShape8.Visible = False
+        LineShape9.Visible = False
+        LineShape10.Visible = False
+
+
+        'elementi che vengono stampati
+        Label1.Visible = True
+        Label16.Visible = True
+
+        PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
+
+        ' Changes made for printing are not undone, so the form closes.
+        Me.Close()
+
+    End Sub
+End Class
