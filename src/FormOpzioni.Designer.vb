@@ -570,9 +570,9 @@ Partial Class FormOpzioni
         'SegretariaDataGridView
         '
         Me.SegretariaDataGridView.AutoGenerateColumns = False
-        Me.SegretariaDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.SegretariaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SegretariaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
+        Me.SegretariaDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.SegretariaDataGridView.DataSource = Me.SegretariaBindingSource
         Me.SegretariaDataGridView.Location = New System.Drawing.Point(8, 94)
         Me.SegretariaDataGridView.Name = "SegretariaDataGridView"

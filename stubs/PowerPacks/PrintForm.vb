@@ -10,7 +10,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Inherits Component
 
         Public Enum PrintOption
-            FullWindow
             ClientAreaOnly
         End Enum
 
