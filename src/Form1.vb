@@ -240,4 +240,10 @@ Public Class Form1
         End If
 
     End Sub
+
+    Public Shadows Function Validate() As Boolean
+        WriteBoundValues(Me)
+        Return MyBase.Validate()
+    End Function
+
 End Class

@@ -28,7 +28,7 @@ Partial Class Form3
         Me.SegretariaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SegretariaTableAdapter = New Ricevute.DatabaseDataSetTableAdapters.SegretariaTableAdapter()
         Me.TableAdapterManager = New Ricevute.DatabaseDataSetTableAdapters.TableAdapterManager()
-        Me.SegretariaDataGridView = New System.Windows.Forms.DataGridView()
+        Me.SegretariaDataGridView = New Ricevute.RowHeaderGrid()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CognomeTextBox = New System.Windows.Forms.TextBox()
         Me.NomeTextBox = New System.Windows.Forms.TextBox()
@@ -308,7 +308,7 @@ Partial Class Form3
     Friend WithEvents SegretariaBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SegretariaTableAdapter As Ricevute.DatabaseDataSetTableAdapters.SegretariaTableAdapter
     Friend WithEvents TableAdapterManager As Ricevute.DatabaseDataSetTableAdapters.TableAdapterManager
-    Friend WithEvents SegretariaDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents SegretariaDataGridView As Ricevute.RowHeaderGrid
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CognomeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents NomeTextBox As System.Windows.Forms.TextBox

@@ -28,7 +28,7 @@ Partial Class FormMed
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.TableAdapterManager = New Ricevute.DatabaseDataSetTableAdapters.TableAdapterManager()
         Me.TimbroTableAdapter = New Ricevute.DatabaseDataSetTableAdapters.TimbroTableAdapter()
-        Me.TimbroDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TimbroDataGridView = New Ricevute.RowHeaderGrid()
         Me.CoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TimbroBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DatabaseDataSet = New Ricevute.DatabaseDataSet()
@@ -231,7 +231,7 @@ Partial Class FormMed
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents TableAdapterManager As Ricevute.DatabaseDataSetTableAdapters.TableAdapterManager
     Friend WithEvents TimbroTableAdapter As Ricevute.DatabaseDataSetTableAdapters.TimbroTableAdapter
-    Friend WithEvents TimbroDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TimbroDataGridView As Ricevute.RowHeaderGrid
     Friend WithEvents CoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TimbroBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DatabaseDataSet As Ricevute.DatabaseDataSet

@@ -131,4 +131,10 @@ Public Class FormOpzioni
         End If
     End Sub
 
+
+    Public Shadows Function Validate() As Boolean
+        WriteBoundValues(Me)
+        Return MyBase.Validate()
+    End Function
+
 End Class

@@ -25,7 +25,7 @@ Partial Class FormPaz
         Me.components = New System.ComponentModel.Container()
         Me.PazientiDataTable = New System.Data.DataTable()
         Me.PazientiBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.PazientiDataGridView = New System.Windows.Forms.DataGridView()
+        Me.PazientiDataGridView = New Ricevute.RowHeaderGrid()
         Me.CognomeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NomeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CodiceFiscaleDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -59,7 +59,6 @@ Partial Class FormPaz
         Me.PazientiDataGridView.AutoGenerateColumns = False
         Me.PazientiDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.PazientiDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CognomeDataGridViewTextBoxColumn, Me.NomeDataGridViewTextBoxColumn, Me.CodiceFiscaleDataGridViewTextBoxColumn, Me.NascitaDataGridViewTextBoxColumn})
-        Me.PazientiDataGridView.DataSource = Me.PazientiBindingSource
         Me.PazientiDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PazientiDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.PazientiDataGridView.Name = "PazientiDataGridView"
@@ -226,7 +225,7 @@ Partial Class FormPaz
     End Sub
     Friend WithEvents PazientiDataTable As System.Data.DataTable
     Friend WithEvents PazientiBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents PazientiDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PazientiDataGridView As Ricevute.RowHeaderGrid
     Friend WithEvents CognomeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NomeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CodiceFiscaleDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -8,7 +8,7 @@ Public Class FormPaz
             Using conn As New OdbcConnection(My.Settings.MilleConnectionString)
                 Dim da As New OdbcDataAdapter("SELECT cognome, nome, resid_indi, resid_civico, comu_resid, resid_pro, codice_fiscale, comune_di_nascita, provincia_nascita, nascita FROM pazienti ORDER BY cognome, nome", conn)
                 da.Fill(Me.PazientiDataTable)
-                Me.PazientiBindingSource.ResetBindings(True)
+                Me.PazientiDataGridView.DataSource = Me.PazientiBindingSource
             End Using
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)

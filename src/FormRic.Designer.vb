@@ -34,7 +34,7 @@ Partial Class FormRic
         Me.RicevutaTextBox = New System.Windows.Forms.TextBox()
         Me.TariffaTextBox = New System.Windows.Forms.TextBox()
         Me.IvaTextBox = New System.Windows.Forms.TextBox()
-        Me.CostoDataGridView = New System.Windows.Forms.DataGridView()
+        Me.CostoDataGridView = New Ricevute.RowHeaderGrid()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -183,7 +183,7 @@ Partial Class FormRic
     Friend WithEvents RicevutaTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TariffaTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IvaTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents CostoDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CostoDataGridView As Ricevute.RowHeaderGrid
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn

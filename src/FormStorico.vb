@@ -45,4 +45,10 @@ Public Class FormStorico
         My.Forms.FormReport.Show()
 
     End Sub
+
+    Public Shadows Function Validate() As Boolean
+        WriteBoundValues(Me)
+        Return MyBase.Validate()
+    End Function
+
 End Class

@@ -59,6 +59,7 @@ Friend Module Ui
                                For Each frm In Application.OpenForms.Cast(Of Form).ToList()
                                    If frm.GetType().Name = "MessageBoxForm" Then
                                        Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
+                                       Console.WriteLine(Messages.Last())
                                        frm.Close()
                                    End If
                                Next
@@ -93,11 +94,11 @@ Friend Module Ui
         End While
     End Sub
 
-    ' As a click on the row header: the row becomes current, then the grid raises RowHeaderMouseClick.
+    ' A left click in the middle of the row's header.
     Public Sub ClickRowHeader(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        Dim raise = GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        raise.Invoke(grid, {New DataGridViewCellMouseEventArgs(-1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        Dim r = grid.GetRowDisplayRectangle(row, False)
+        Dim click = GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        click.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, grid.RowHeadersWidth \ 2, r.Top + r.Height \ 2, 0)})
         Pump()
     End Sub
 End Module

@@ -1,0 +1,40 @@
+' The runs that end the program with End: a test starts this assembly as a program of its own
+' (mono Ricevute.Tests.exe job dataDirectory); exit code 0 means the program ended itself.
+Friend Module Child
+    Sub Main(args As String())
+        AppDomain.CurrentDomain.SetData("DataDirectory", args(1))
+        WatchBoxes()
+        If args(0) = "FormOpzioni" Then
+            Dim frm = F.FormOpzioni
+            frm.Show()
+            Pump()
+            frm.DatabaseDataSet.Costo.Rows(0)("Tariffa") = 50D
+            frm.DatabaseDataSet.Timbro.Rows.Add(Nothing, "Dott. Bianchi", "Medico chirurgo")
+            frm.TimbroBindingSource.Position = 0
+            frm.TabControl1.SelectedTab = frm.TabPage3
+            Pump()
+            frm.ListBox1.SelectedItem = "PDF"
+            frm.SopraTextBox.Text = "12"
+            frm.TabControl1.SelectedTab = frm.TabPage4
+            Pump()
+            frm.FirmaTextBox.Text = "/tmp/firma.bmp"
+            frm.DatabaseDataSet.Segretaria.Rows.Add(Nothing, "Verdi")
+            frm.Button1.PerformClick()
+        Else
+            Dim frm = CType(CallByName(F, args(0), CallType.Get), Form)
+            frm.Show()
+            Pump()
+            CType(frm.Controls.Find("Button1", True)(0), Button).PerformClick()
+        End If
+        Environment.Exit(3)
+    End Sub
+
+    Public Function RunChild(job As String) As String
+        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ricevute.Tests.exe")
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & job & " """ & CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim out = p.StandardOutput.ReadToEndAsync()
+        Assert.True(p.WaitForExit(60000), job & " did not end")
+        Assert.Equal(0, p.ExitCode)
+        Return out.Result
+    End Function
+End Module

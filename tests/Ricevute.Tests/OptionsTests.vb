@@ -1,0 +1,34 @@
+Public Class OptionsTests
+
+    <Fact>
+    Public Sub AggiornaSavesTariffsStampsAndSecretariesAndEndsTheProgram()
+        Run(Sub()
+                Dim out = RunChild("FormOpzioni")
+                Assert.Contains("L'aggiornamento ha avuto successo, riavviare il programma", out)
+                Assert.Equal("50", Sql("SELECT Tariffa FROM Costo WHERE Ricevuta = 'CERTIFICATO INAIL';"))
+                Assert.Equal("Dott. Bianchi|Medico chirurgo|PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Co, Chir, Printer, Firma, Sopra, Numero FROM Timbro;"))
+                Assert.Equal("Verdi", Sql("SELECT Cognome FROM Segretaria;"))
+                F.FormMed.Show()
+                Pump()
+                Assert.Equal("Dott. Bianchi", F.FormMed.TimbroDataGridView.Rows(0).Cells(0).Value)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalcolaSplitsAGrossAmountOrSaysErrore()
+        Run(Sub()
+                Dim frm = F.FormOpzioni
+                frm.Show()
+                frm.TabControl1.SelectedTab = CType(frm.Button4.Parent, TabPage)
+                Pump()
+                frm.IncTextBox.Text = "121"
+                frm.Button4.PerformClick()
+                Assert.Equal({"100,00", "21,00"}, {frm.TextBox7.Text, frm.TextBox6.Text})
+                frm.IncTextBox.Text = "cento"
+                frm.Button4.PerformClick()
+                Pump()
+                Assert.Equal({"Errore"}, Messages)
+            End Sub)
+    End Sub
+
+End Class
