@@ -637,6 +637,7 @@ Partial Class Form2
         'TimbroBindingSource
         '
         Me.TimbroBindingSource.DataMember = "Timbro"
+        Me.TimbroBindingSource.DataSource = Me.DatabaseDataSet
         '
         'Button1
         '

@@ -12,6 +12,9 @@ Public Class FormStorico
 
     Private Sub FormStorico_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         My.Forms.MDIParent1.ToolStripStatusLabel.Text = "Storico delle ricevute"
+        For Each t In {CostoTextBox, TotaleTextBox, IvaTextBox, RitenTextBox, PagatoTextBox}
+            t.DataBindings("Text").FormattingEnabled = True
+        Next
         Me.TimbroTableAdapter.Fill(Me.DatabaseDataSet.Timbro)
         ' ClearBeforeFill is set, so reloading replaces rows rather than appending.
         Me.StoricoTableAdapter.Fill(Me.DatabaseDataSet.Storico)

@@ -9,15 +9,16 @@ Friend Module Child
             frm.Show()
             Pump()
             frm.DatabaseDataSet.Costo.Rows(0)("Tariffa") = 50D
-            frm.DatabaseDataSet.Timbro.Rows.Add(Nothing, "Dott. Bianchi", "Medico chirurgo")
-            frm.TimbroBindingSource.Position = 0
+            Dim grid = frm.TimbroDataGridView
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "Dott. Bianchi"
+            grid.EndEdit()
+            frm.FirmaTextBox.Text = "/tmp/firma.bmp"
             frm.TabControl1.SelectedTab = frm.TabPage3
             Pump()
             frm.ListBox1.SelectedItem = "PDF"
             frm.SopraTextBox.Text = "12"
-            frm.TabControl1.SelectedTab = frm.TabPage4
-            Pump()
-            frm.FirmaTextBox.Text = "/tmp/firma.bmp"
             frm.DatabaseDataSet.Segretaria.Rows.Add(Nothing, "Verdi")
             frm.Button1.PerformClick()
         Else

@@ -6,11 +6,11 @@ Public Class OptionsTests
                 Dim out = RunChild("FormOpzioni")
                 Assert.Contains("L'aggiornamento ha avuto successo, riavviare il programma", out)
                 Assert.Equal("50", Sql("SELECT Tariffa FROM Costo WHERE Ricevuta = 'CERTIFICATO INAIL';"))
-                Assert.Equal("Dott. Bianchi|Medico chirurgo|PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Co, Chir, Printer, Firma, Sopra, Numero FROM Timbro;"))
+                Assert.Equal("PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Printer, Firma, Sopra, Numero FROM Timbro WHERE Co = 'Dott. Bianchi';"))
                 Assert.Equal("Verdi", Sql("SELECT Cognome FROM Segretaria;"))
                 F.FormMed.Show()
                 Pump()
-                Assert.Equal("Dott. Bianchi", F.FormMed.TimbroDataGridView.Rows(0).Cells(0).Value)
+                Assert.Contains("Dott. Bianchi", F.FormMed.TimbroDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString()))
             End Sub)
     End Sub
 

@@ -43,8 +43,9 @@ Friend Module Ui
                      Catch ex As Exception
                          err = ex
                      Finally
-                         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
-                             frm.Close()
+                         Dim forms = Ricevute.My.MyProject.Forms
+                         For Each fld In forms.GetType().GetFields().Where(Function(x) x.FieldType.IsSubclassOf(GetType(Form)) AndAlso x.GetValue(forms) IsNot Nothing)
+                             forms.GetType().GetProperty(fld.Name.Substring(2)).SetValue(forms, Nothing)
                          Next
                          done.Set()
                      End Try
@@ -96,6 +97,7 @@ Friend Module Ui
 
     ' A left click in the middle of the row's header.
     Public Sub ClickRowHeader(grid As DataGridView, row As Integer)
+        Pump()
         Dim r = grid.GetRowDisplayRectangle(row, False)
         Dim click = GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
         click.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, grid.RowHeadersWidth \ 2, r.Top + r.Height \ 2, 0)})
