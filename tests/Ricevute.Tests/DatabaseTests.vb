@@ -59,6 +59,20 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub FormReportShowsTheSelectedRowsDoctorOnly()
+        Run(Sub()
+                Sql("INSERT INTO Storico (N, Tipo, Cognome, Costo, Medico) VALUES (1, 'VISITA', 'Rossi', 100, 'Dott. Neri'), (2, 'VISITA', 'Bianchi', 80, 'Dott. Gialli'), (3, 'CONTROLLO', 'Verdi', 50, 'Dott. Neri');")
+                F.FormStorico.Show()
+                Pump()
+                F.FormStorico.Button5.PerformClick()
+                Pump()
+                Dim grid = F.FormReport.ReportViewer1.Grid
+                Assert.Equal({"N.", "Data", "Tipo", "Cognome", "Nome", "Costo", "IVA", "Ritenuta", "Pagato"}, grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                Assert.Equal({"Rossi", "Verdi"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FillByKeepsOnlyTheGivenDoctor()
         Run(Sub()
                 Sql("INSERT INTO Timbro (Co) VALUES ('A'), ('B'); INSERT INTO Storico (N, Medico) VALUES (1, 'A'), (2, 'B'), (3, 'A');")

@@ -134,6 +134,24 @@ Public Class PrintTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PatientChosenInFormPazFillsTheBoxesThatForm1AndFormInailRead()
+        Run(Sub()
+                Doctor("PDF")
+                Patients()
+                F.FormMed.Show()
+                ClickRowHeader(F.FormMed.TimbroDataGridView, 0)
+                ClickRowHeader(F.FormRic.CostoDataGridView, 1)
+                Dim p = F.FormPaz
+                Assert.Equal(2, p.PazientiDataGridView.Rows.Count)
+                ClickRowHeader(p.PazientiDataGridView, 1)
+                Assert.Equal("VERDI|LUIGI|VIA ROMA|1|MILANO|MI|VRDLGU60C02F839X|NAPOLI|NA|02/03/1960", String.Join("|", p.CognomeTextBox.Text, p.NomeTextBox.Text, p.Resid_indiTextBox.Text,
+                    p.Resid_civicoTextBox.Text, p.Comu_residTextBox.Text, p.Resid_proTextBox.Text, p.Codice_fiscaleTextBox.Text, p.Comune_di_nascitaTextBox.Text, p.Provincia_nascitaTextBox.Text, p.NascitaDateTimePicker.Text))
+                Assert.True(F.Form1.Visible)
+                Assert.False(F.FormInail.Visible)
+            End Sub)
+    End Sub
+
     ' A doctor with number 41, margins 10 and blank signature images, printing to the given printer.
     Private Shared Sub Doctor(printer As String)
         Dim dir = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
