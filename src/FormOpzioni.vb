@@ -134,6 +134,7 @@ Public Class FormOpzioni
 
     Public Shadows Function Validate() As Boolean
         WriteBoundValues(Me)
+        DropEmptyNewRows(CostoBindingSource, TimbroBindingSource, SegretariaBindingSource)
         Return MyBase.Validate()
     End Function
 

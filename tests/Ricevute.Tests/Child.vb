@@ -9,17 +9,15 @@ Friend Module Child
             frm.Show()
             Pump()
             frm.DatabaseDataSet.Costo.Rows(0)("Tariffa") = 50D
-            Dim grid = frm.TimbroDataGridView
-            grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = "Dott. Bianchi"
-            grid.EndEdit()
+            TypeInNewRow(frm.TimbroDataGridView, "Dott. Bianchi")
             frm.FirmaTextBox.Text = "/tmp/firma.bmp"
-            frm.TabControl1.SelectedTab = frm.TabPage3
-            Pump()
+            For Each page In {frm.TabPage3, frm.TabPage2, frm.TabPage1}
+                frm.TabControl1.SelectedTab = page
+                Pump()
+            Next
             frm.ListBox1.SelectedItem = "PDF"
             frm.SopraTextBox.Text = "12"
-            frm.DatabaseDataSet.Segretaria.Rows.Add(Nothing, "Verdi")
+            TypeInNewRow(frm.SegretariaDataGridView, "Verdi")
             frm.Button1.PerformClick()
         Else
             Dim frm = CType(CallByName(F, args(0), CallType.Get), Form)
@@ -28,6 +26,15 @@ Friend Module Child
             CType(frm.Controls.Find("Button1", True)(0), Button).PerformClick()
         End If
         Environment.Exit(3)
+    End Sub
+
+    ' As a user does: the current cell put on the grid's new row, a value typed in its first column.
+    Private Sub TypeInNewRow(grid As DataGridView, text As String)
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+        Pump()
     End Sub
 
     Public Function RunChild(job As String) As String

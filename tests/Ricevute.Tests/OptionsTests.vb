@@ -8,6 +8,7 @@ Public Class OptionsTests
                 Assert.Equal("50", Sql("SELECT Tariffa FROM Costo WHERE Ricevuta = 'CERTIFICATO INAIL';"))
                 Assert.Equal("PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Printer, Firma, Sopra, Numero FROM Timbro WHERE Co = 'Dott. Bianchi';"))
                 Assert.Equal("Verdi", Sql("SELECT Cognome FROM Segretaria;"))
+                Assert.Equal("0|0|0", Sql("SELECT (SELECT COUNT(*) FROM Timbro WHERE Co IS NULL), (SELECT COUNT(*) FROM Costo WHERE Ricevuta IS NULL), (SELECT COUNT(*) FROM Segretaria WHERE Cognome IS NULL);"))
                 F.FormMed.Show()
                 Pump()
                 Assert.Contains("Dott. Bianchi", F.FormMed.TimbroDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString()))
