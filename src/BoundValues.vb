@@ -21,13 +21,14 @@ Friend Module BoundValues
     End Sub
 
     ' Mono's DataGridView also keeps each new row that its current cell entered, where .NET drops it
-    ' again when nothing was typed in it: FormOpzioni drops such rows before it writes its tables.
+    ' again when nothing was typed in it (WriteBoundValues may have put empty texts there): FormOpzioni
+    ' drops such rows before it writes its tables.
     Friend Sub DropEmptyNewRows(ByVal ParamArray sources() As BindingSource)
         For Each source In sources
             source.EndEdit()
             Dim table = CType(source.List, DataView).Table
             For Each row In table.Select("", "", DataViewRowState.Added)
-                If table.Columns.Cast(Of DataColumn).All(Function(c) c.AutoIncrement OrElse row(c).Equals(c.DefaultValue)) Then row.Delete()
+                If table.Columns.Cast(Of DataColumn).All(Function(c) c.AutoIncrement OrElse row(c).Equals(c.DefaultValue) OrElse row(c).Equals("")) Then row.Delete()
             Next
         Next
     End Sub

@@ -4,7 +4,7 @@ Friend Module Child
     Sub Main(args As String())
         AppDomain.CurrentDomain.SetData("DataDirectory", args(1))
         WatchBoxes()
-        If args(0) = "FormOpzioni" Then
+        If args(0) = "TypeInFormOpzioni" Then
             Dim frm = F.FormOpzioni
             frm.Show()
             Pump()

@@ -3,7 +3,7 @@ Public Class OptionsTests
     <Fact>
     Public Sub AggiornaSavesTariffsStampsAndSecretariesAndEndsTheProgram()
         Run(Sub()
-                Dim out = RunChild("FormOpzioni")
+                Dim out = RunChild("TypeInFormOpzioni")
                 Assert.Contains("L'aggiornamento ha avuto successo, riavviare il programma", out)
                 Assert.Equal("50", Sql("SELECT Tariffa FROM Costo WHERE Ricevuta = 'CERTIFICATO INAIL';"))
                 Assert.Equal("PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Printer, Firma, Sopra, Numero FROM Timbro WHERE Co = 'Dott. Bianchi';"))
@@ -12,6 +12,12 @@ Public Class OptionsTests
                 F.FormMed.Show()
                 Pump()
                 Assert.Contains("Dott. Bianchi", F.FormMed.TimbroDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString()))
+                ' Opened again, as a restarted program opens it: the saved doctor, and Aggiorna adds no row.
+                F.FormOpzioni.Show()
+                Pump()
+                Assert.Equal({"Dott. Bianchi", "/tmp/firma.bmp"}, {CStr(F.FormOpzioni.TimbroDataGridView.Rows(0).Cells(0).Value), F.FormOpzioni.FirmaTextBox.Text})
+                RunChild("FormOpzioni")
+                Assert.Equal("1|3|1", Sql("SELECT (SELECT COUNT(*) FROM Timbro), (SELECT COUNT(*) FROM Costo), (SELECT COUNT(*) FROM Segretaria);"))
             End Sub)
     End Sub
 
