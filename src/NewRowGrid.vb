@@ -7,14 +7,18 @@ Public Class NewRowGrid
 
     Protected Overrides Sub OnUserAddedRow(ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
         Dim list = BindingContext(DataSource, DataMember)
-        If Rows.Count - 1 = list.Count Then list.AddNew()
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.OnUserAddedRow(e)
+        ElseIf Rows.Count - 1 = list.Count Then
+            list.AddNew()
+        End If
     End Sub
 
     ' Mono's grid shows an added row a second time when the list commits it: its rows are then read again.
     Protected Overrides Sub OnDataSourceChanged(ByVal e As System.EventArgs)
         MyBase.OnDataSourceChanged(e)
         Dim source = CType(DataSource, BindingSource)
-        AddHandler source.ListChanged, Sub() If IsHandleCreated Then BeginInvoke(Sub() If Rows.Count - 1 <> source.Count Then source.ResetBindings(False))
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler source.ListChanged, Sub() If IsHandleCreated Then BeginInvoke(Sub() If Rows.Count - 1 <> source.Count Then source.ResetBindings(False))
     End Sub
 
 End Class
