@@ -14,7 +14,7 @@ Public Class Form1
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
-        Dim iva, totale, costo, riten, b1 As Single
+        Dim iva, totale, costo, riten, b1 As Double
 
         TextBox8.Text = FormPaz.CognomeTextBox.Text
         TextBox9.Text = FormPaz.NomeTextBox.Text
@@ -39,9 +39,9 @@ Public Class Form1
         TextBox18.Text = TextBox15.Text
         TextBox18.ForeColor = Color.Black
 
-        costo = CSng(TextBox18.Text)
-        iva = CSng(TextBox19.Text)
-        riten = CSng(TextBox17.Text)
+        costo = CDbl(TextBox18.Text)
+        iva = CDbl(TextBox19.Text)
+        riten = CDbl(TextBox17.Text)
 
         ' Stamp duty of 1.81 applies only above 77.45 and when no VAT is set. For example, a fee
         ' of 100 with no withholding gives a total of 101.81.
@@ -66,7 +66,7 @@ Public Class Form1
 
             strFirma = FirmaTextBox.Text
 
-            Me.PictureBox1.Image = Image.FromFile(strFirma)
+            Me.PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strFirma)))
 
         Catch ex As Exception
             MsgBox("Impostare un'immagine di firma valida in opzioni")
@@ -75,6 +75,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+
+        ' A fee left stale by an edited tariff is recopied first, as a click on it does.
+        If TextBox18.Text = "Click qui" Then TextBox18_Click(sender, e)
 
         ' This matches the text written by Format with the "##,##0.00" pattern, so it depends on a
         ' comma decimal separator in the current culture.
@@ -94,17 +97,17 @@ Public Class Form1
         Dim dataStoricoRow As DatabaseDataSet.StoricoRow
 
 
-        str = SopraTextBox.Text
-        spsx = SinistraTextBox.Text
-        spdx = DestraTextBox.Text
-
-        ' Margins are in hundredths of an inch, and 1 mm is 3.937 of them. For example, a 10 mm
-        ' top margin gives 39.37, which is stored as 39.
-        sta = str * 3.937
-        mms = spsx * 3.937
-        mmd = spdx * 3.937
-
         Try
+
+            str = SopraTextBox.Text
+            spsx = SinistraTextBox.Text
+            spdx = DestraTextBox.Text
+
+            ' Margins are in hundredths of an inch, and 1 mm is 3.937 of them. For example, a 10 mm
+            ' top margin gives 39.37, which is stored as 39.
+            sta = str * 3.937
+            mms = spsx * 3.937
+            mmd = spdx * 3.937
 
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
 
@@ -125,7 +128,13 @@ Public Class Form1
             PrintForm1.Print(Me, PrintForm.PrintOption.ClientAreaOnly)
 
         Catch ex As Exception
-            MsgBox("La stampante non è stata selezionata")
+            MsgBox("La stampante non è stata selezionata" & vbCrLf & ex.Message)
+            Me.Button1.Visible = True
+            SopraTextBox.Visible = True
+            SinistraTextBox.Visible = True
+            DestraTextBox.Visible = True
+            PrinterTextBox.Visible = True
+            FirmaTextBox.Visible = True
             ' Leaving here skips both database updates, so the advanced receipt number and the
             ' history row are never saved.
             Exit Sub
@@ -193,8 +202,8 @@ Public Class Form1
 
     Private Sub TextBox15_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox15.TextChanged
 
-        ' Marks the fee shown as stale until TextBox18 is clicked, which recopies it and
-        ' recomputes the total.
+        ' Marks the fee shown as stale until TextBox18 is clicked or Stampa is pressed, which
+        ' recopies it and recomputes the total.
         TextBox18.Text = "Click qui"
         TextBox18.ForeColor = Color.Red
 
@@ -202,15 +211,15 @@ Public Class Form1
 
     Private Sub TextBox19_Click(sender As System.Object, e As System.EventArgs) Handles TextBox19.Click
 
-        Dim iva, totale, costo, riten As Single
+        Dim iva, totale, costo, riten As Double
 
-        costo = CSng(TextBox18.Text)
+        costo = CDbl(TextBox18.Text)
 
         ' VAT is 21% of the fee. For example, 100 gives 21.00 VAT and 121.00 minus withholding as
         ' the total.
         iva = costo / 100 * 21
 
-        riten = CSng(TextBox17.Text)
+        riten = CDbl(TextBox17.Text)
         totale = costo + iva - riten
         TextBox19.Text = Format(iva, "##,##0.00")
         TextBox20.Text = Format(totale, "##,##0.00")
@@ -223,18 +232,23 @@ Public Class Form1
         TextBox18.ForeColor = Color.Black
         TextBox20.Text = TextBox18.Text
 
-        Dim iva, b1, totale, costo, riten As Single
+        Dim iva, b1, totale, costo, riten As Double
 
-        costo = CSng(TextBox18.Text)
-        iva = CSng(TextBox19.Text)
+        costo = CDbl(TextBox18.Text)
+        iva = CDbl(TextBox19.Text)
 
-        riten = CSng(TextBox17.Text)
+        riten = CDbl(TextBox17.Text)
 
         If costo > 77.45 And iva = 0 Then
 
             b1 = 1.81
             totale = costo + b1 - riten
             TextBox19.Text = Format(b1, "##,##0.00")
+            TextBox20.Text = Format(totale, "##,##0.00")
+
+        Else
+
+            totale = costo + iva - riten
             TextBox20.Text = Format(totale, "##,##0.00")
 
         End If

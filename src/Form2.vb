@@ -31,9 +31,13 @@ Public Class Form2
         Dim firma As String
         firma = FormStorico.FirmaTextBox.Text
 
-        ' Throws if the stored signature path is empty, missing or not an image, and the form does
-        ' not load. The file stays open while the image is in use.
-        PictureBox1.Image = Bitmap.FromFile(firma)
+        ' An empty, missing or unreadable signature path is reported and the form loads without the
+        ' image. The file is read into memory, so it is not kept open.
+        Try
+            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(firma)))
+        Catch ex As Exception
+            MsgBox("Impostare un'immagine di firma valida in opzioni")
+        End Try
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -46,28 +50,29 @@ Public Class Form2
         Dim spazioaltosx As Single
         Dim spazioaltosopra As Single
 
-        'conversione radiazzioni
-        Dim spazio2 As Single
-        ' Text converts to Single with the current culture; empty or non-numeric text throws here,
-        ' before the Try.
-        spazio2 = SopraTextBox.Text
-
-        Dim spazio3 As Single
-        spazio3 = SinistraTextBox.Text
-
-        Dim spazio1 As Single
-        spazio1 = DestraTextBox.Text
-
-        'conversione pollici
-        spazioaltosopra = spazio2 * 3.937
-
-        spazioaltosx = spazio3 * 3.937
-
-        spazioaltodx = spazio1 * 3.937
-
         'invio alla stampante i valori corretti
         Try
-            ' Any failure in this block is reported as an unselected printer.
+            ' Any failure in this block is reported with its cause, and the button and the settings
+            ' boxes are shown again.
+            'conversione radiazzioni
+            Dim spazio2 As Single
+            ' Text converts to Single with the current culture; empty or non-numeric text throws here,
+            ' and the Catch below reports it.
+            spazio2 = SopraTextBox.Text
+
+            Dim spazio3 As Single
+            spazio3 = SinistraTextBox.Text
+
+            Dim spazio1 As Single
+            spazio1 = DestraTextBox.Text
+
+            'conversione pollici
+            spazioaltosopra = spazio2 * 3.937
+
+            spazioaltosx = spazio3 * 3.937
+
+            spazioaltodx = spazio1 * 3.937
+
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
 
             ' Margins are whole hundredths of an inch. For example, 10 mm × 3.937 = 39.37, which
@@ -82,29 +87,29 @@ Public Class Form2
             DestraTextBox.Visible = False
             PrinterTextBox.Visible = False
 
+            'elementi che non vengono stampati
+            Label14.Visible = False
+            Label15.Visible = False
+            LineShape7.Visible = False
+            LineShape8.Visible = False
+            LineShape9.Visible = False
+            LineShape10.Visible = False
+
+            'elementi che vengono stampati
+            Label1.Visible = True
+            Label16.Visible = True
+
             'stampa
             PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
         Catch ex As Exception
-            MsgBox("La stampante non è stata selezionata")
+            MsgBox("La stampante non è stata selezionata" & vbCrLf & ex.Message)
             Button1.Visible = True
+            SopraTextBox.Visible = True
+            SinistraTextBox.Visible = True
+            DestraTextBox.Visible = True
+            PrinterTextBox.Visible = True
             Exit Sub
         End Try
-
-
-        'elementi che non vengono stampati
-        Label14.Visible = False
-        Label15.Visible = False
-        LineShape7.Visible = False
-        LineShape8.Visible = False
-        LineShape9.Visible = False
-        LineShape10.Visible = False
-
-
-        'elementi che vengono stampati
-        Label1.Visible = True
-        Label16.Visible = True
-
-        PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
 
         ' Changes made for printing are not undone, so the form closes.
         Me.Close()

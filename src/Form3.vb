@@ -29,15 +29,17 @@ Public Class Form3
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        Dim imp, iva, tot As Single
+        Dim imp, iva, tot As Double
 
-        ' For non-numeric text the VAT, total and grid keep their previous state, so stale figures
-        ' stay shown.
-        If Not IsNumeric(TextBox2.Text) Then Exit Sub
+        ' For non-numeric text the grid is disabled again, so the VAT and total last shown cannot be
+        ' copied.
+        If Not IsNumeric(TextBox2.Text) Then
+            SegretariaDataGridView.Enabled = False
+            Exit Sub
+        End If
 
         imp = TextBox2.Text
-        ' Example: an amount of 100 gives VAT 21.00 and a total of 121.00. Single holds only about
-        ' seven significant digits.
+        ' Example: an amount of 100 gives VAT 21.00 and a total of 121.00.
         iva = imp / 100 * 21
         tot = imp + iva
 

@@ -22,7 +22,7 @@ Public Class FormInail
 
         Try
             Dim i As String = FirmatTextBox.Text
-            PictureBox1.Image = Image.FromFile(i)
+            PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(i)))
         Catch ex As Exception
             MsgBox("Impostare un'immagine di firma con timbro in opzioni")
         End Try
@@ -39,19 +39,18 @@ Public Class FormInail
         Dim Millimetri_distanza_alto, Millimetri_distanza_lati, Millimetri_distanza_lati_DEstra As Single
         Dim sopra, sinistra, destra As Single
 
-        ' The Timbro values must be numeric millimetres; they are converted outside the Try.
-        sopra = SopraTextBox.Text
-        sinistra = SinistraTextBox.Text
-        destra = DestraTextBox.Text
-
-        ' The factor turns millimetres into hundredths of an inch, the unit of Margins; 10 mm
-        ' gives 39.37, stored as 39.
-        Millimetri_distanza_alto = sopra * 3.937
-        Millimetri_distanza_lati = sinistra * 3.937
-        Millimetri_distanza_lati_DEstra = destra * 3.937
-
-
         Try
+            ' The Timbro values must be numeric millimetres; a failed conversion is caught below.
+            sopra = SopraTextBox.Text
+            sinistra = SinistraTextBox.Text
+            destra = DestraTextBox.Text
+
+            ' The factor turns millimetres into hundredths of an inch, the unit of Margins; 10 mm
+            ' gives 39.37, stored as 39.
+            Millimetri_distanza_alto = sopra * 3.937
+            Millimetri_distanza_lati = sinistra * 3.937
+            Millimetri_distanza_lati_DEstra = destra * 3.937
+
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = Millimetri_distanza_alto
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = Millimetri_distanza_lati
@@ -65,7 +64,14 @@ Public Class FormInail
 
             PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
         Catch ex As Exception
-            MsgBox("La stampante non è stata selezionata")
+            MsgBox("La stampante non è stata selezionata" & vbCrLf & ex.Message)
+            Button2.Visible = True
+            DateTimePicker1.Visible = True
+            SopraTextBox.Visible = True
+            SinistraTextBox.Visible = True
+            DestraTextBox.Visible = True
+            PrinterTextBox.Visible = True
+            FirmatTextBox.Visible = True
             Exit Sub
         End Try
 

@@ -21,11 +21,12 @@ Public Class PrintTests
                 Assert.Equal("42", F.Form1.NumeroTextBox.Text)
                 Assert.Equal("1,81", F.Form1.TextBox19.Text)
                 Assert.Equal("101,81", F.Form1.TextBox20.Text)
+                F.Form1.TextBox15.Text = "120"
                 F.Form1.Button1.PerformClick()
                 Assert.Equal(2, NewPdfs(before, 2).Count)
                 Assert.Equal("Applica bollo di euro 1,81 !", String.Join("|", Messages))
                 Assert.Equal("42", Sql("SELECT Numero FROM Timbro;"))
-                Assert.Equal("42|VISITA|VERDI|100|1.81|101.81|ROSSI MARIO", Sql("SELECT N, Tipo, Cognome, Costo, Iva, Pagato, Medico FROM Storico;"))
+                Assert.Equal("42|VISITA|VERDI|120|1.81|121.81|ROSSI MARIO", Sql("SELECT N, Tipo, Cognome, Costo, Iva, Pagato, Medico FROM Storico;"))
             End Sub)
     End Sub
 
@@ -42,6 +43,9 @@ Public Class PrintTests
                 Click(F.Form1.TextBox19)
                 Assert.Equal("21,00", F.Form1.TextBox19.Text)
                 Assert.Equal("121,00", F.Form1.TextBox20.Text)
+                F.Form1.TextBox15.Text = "200"
+                Click(F.Form1.TextBox18)
+                Assert.Equal("200|221,00", F.Form1.TextBox18.Text & "|" & F.Form1.TextBox20.Text)
                 F.Form1.Close()
                 ClickRowHeader(F.FormRic.CostoDataGridView, 4)
                 ClickRowHeader(F.FormPaz.PazientiDataGridView, 0)
@@ -64,7 +68,7 @@ Public Class PrintTests
                 ClickRowHeader(F.FormPaz.PazientiDataGridView, 0)
                 F.Form1.Button1.PerformClick()
                 Assert.Empty(NewPdfs(before, 1, 3))
-                Assert.Contains("La stampante non è stata selezionata", Messages)
+                Assert.StartsWith("La stampante non è stata selezionata", Messages.Last())
                 Assert.Equal("41", Sql("SELECT Numero FROM Timbro;"))
                 Assert.Equal("0", Sql("SELECT COUNT(*) FROM Storico;"))
             End Sub)
@@ -88,6 +92,11 @@ Public Class PrintTests
                 Assert.Equal("BIANCHI|ANNA|VIA VERDI|7|TORINO|TO|BNCNNA80A41L219X", String.Join("|", f1.TextBox8.Text, f1.TextBox9.Text, f1.TextBox10.Text, f1.TextBox11.Text, f1.TextBox12.Text, f1.TextBox13.Text, f1.TextBox14.Text))
                 Assert.Equal("100|21,00|121,00", String.Join("|", f1.TextBox15.Text, f1.TextBox19.Text, f1.TextBox20.Text))
                 Assert.Equal("100", f1.TextBox18.Text)
+                F.Form3.TextBox2.Text = "999999,99"
+                Assert.Equal("1.209.999,99", F.Form3.TextBox5.Text)
+                ClickRowHeader(F.Form3.SegretariaDataGridView, 0)
+                Click(f1.TextBox19)
+                Assert.Equal("1.209.999,99", f1.TextBox20.Text)
             End Sub)
     End Sub
 
@@ -106,6 +115,12 @@ Public Class PrintTests
                 Assert.Equal("VERDI|LUIGI|NAPOLI|NA|MILANO|MI|VIA ROMA|1", String.Join("|", fi.TextBox1.Text, fi.TextBox2.Text, fi.TextBox3.Text, fi.TextBox4.Text, fi.TextBox6.Text, fi.TextBox7.Text, fi.TextBox8.Text, fi.TextBox9.Text))
                 Assert.Equal("02/03/1960", fi.TextBox5.Text)
                 Assert.Equal(Today.ToString("dd/MM/yyyy"), fi.TextBox18.Text)
+                fi.SopraTextBox.Text = ""
+                fi.Button2.PerformClick()
+                Assert.True(fi.Button2.Visible)
+                Assert.StartsWith("La stampante non è stata selezionata", Messages.Single())
+                Messages.Clear()
+                fi.SopraTextBox.Text = "10"
                 fi.Button2.PerformClick()
                 Dim pdf = Assert.Single(NewPdfs(before, 1))
                 Assert.Contains("Pages:           3", Tool("pdfinfo", pdf))
@@ -115,10 +130,11 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub CopyOfPastReceiptFromHistoryPrintsTwoPages()
+    Public Sub CopyOfPastReceiptFromHistoryPrintsOnePage()
         Run(Sub()
                 Doctor("PDF")
                 Sql("INSERT INTO Storico (N, Data, Tipo, Cognome, Nome, Via, Num, Localita, Prov, CodFisc, Costo, Totale, Iva, Pagato, Riten, Medico) VALUES (7, '2024-05-06 00:00:00', 'VISITA', 'VERDI', 'LUIGI', 'VIA ROMA', '1', 'MILANO', 'MI', 'VRDLGU60C02F839X', 100, 100, 1.81, 101.81, 0, 'ROSSI MARIO');")
+                Sql("UPDATE Timbro SET Firma = 'manca.bmp';")
                 Dim before = Pdfs()
                 F.FormStorico.Show()
                 Pump()
@@ -126,11 +142,20 @@ Public Class PrintTests
                 Pump()
                 Dim f2 = F.Form2
                 Assert.True(f2.Visible)
+                Assert.Equal("Impostare un'immagine di firma valida in opzioni", Messages.Single())
                 Assert.Equal("ROSSI MARIO|7|VISITA|VERDI|LUIGI|MILANO", String.Join("|", f2.TextBox1.Text, f2.TextBox6.Text, f2.TextBox16.Text, f2.TextBox8.Text, f2.TextBox9.Text, f2.TextBox12.Text))
                 Assert.Equal("100,00|100,00|1,81|101,81", String.Join("|", f2.TextBox15.Text, f2.TextBox18.Text, f2.TextBox19.Text, f2.TextBox20.Text))
+                f2.SopraTextBox.Text = ""
                 f2.Button1.PerformClick()
-                Assert.Equal(2, NewPdfs(before, 2).Count)
-                Assert.Equal("", String.Join("|", Messages))
+                Assert.True(f2.Button1.Visible)
+                f2.SopraTextBox.Text = "10"
+                f2.PrinterTextBox.Text = "NESSUNA"
+                f2.Button1.PerformClick()
+                Assert.True(f2.Button1.Visible And f2.SopraTextBox.Visible And f2.PrinterTextBox.Visible)
+                f2.PrinterTextBox.Text = "PDF"
+                f2.Button1.PerformClick()
+                Assert.Single(NewPdfs(before, 2, 5))
+                Assert.Equal(3, Messages.Count)
             End Sub)
     End Sub
 
