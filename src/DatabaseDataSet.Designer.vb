@@ -213,6 +213,8 @@ Partial Public Class DatabaseDataSet
             columnID.AllowDBNull = false
             columnID.ReadOnly = true
             columnID.Unique = true
+            MyBase.Columns("Tariffa").DefaultValue = CType(0,Decimal)
+            MyBase.Columns("Iva").DefaultValue = CType(0,Decimal)
         End Sub
     End Class
     

@@ -18,6 +18,7 @@ Friend Module Child
             frm.ListBox1.SelectedItem = "PDF"
             frm.SopraTextBox.Text = "12"
             TypeInNewRow(frm.SegretariaDataGridView, "Verdi")
+            TypeInNewRow(frm.CostoDataGridView, "VISITA")
             frm.Button1.PerformClick()
         Else
             Dim frm = CType(CallByName(F, args(0), CallType.Get), Form)

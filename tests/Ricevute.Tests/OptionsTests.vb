@@ -8,6 +8,7 @@ Public Class OptionsTests
                 Assert.Equal("50", Sql("SELECT Tariffa FROM Costo WHERE Ricevuta = 'CERTIFICATO INAIL';"))
                 Assert.Equal("PDF|/tmp/firma.bmp|12.0|0", Sql("SELECT Printer, Firma, Sopra, Numero FROM Timbro WHERE Co = 'Dott. Bianchi';"))
                 Assert.Equal("Verdi", Sql("SELECT Cognome FROM Segretaria;"))
+                Assert.Equal("0|0", Sql("SELECT Tariffa, Iva FROM Costo WHERE Ricevuta = 'VISITA';"))
                 Assert.Equal("0|0|0", Sql("SELECT (SELECT COUNT(*) FROM Timbro WHERE Co IS NULL), (SELECT COUNT(*) FROM Costo WHERE Ricevuta IS NULL), (SELECT COUNT(*) FROM Segretaria WHERE Cognome IS NULL);"))
                 F.FormMed.Show()
                 Pump()
@@ -17,7 +18,7 @@ Public Class OptionsTests
                 Pump()
                 Assert.Equal({"Dott. Bianchi", "/tmp/firma.bmp"}, {CStr(F.FormOpzioni.TimbroDataGridView.Rows(0).Cells(0).Value), F.FormOpzioni.FirmaTextBox.Text})
                 RunChild("FormOpzioni")
-                Assert.Equal("1|3|1", Sql("SELECT (SELECT COUNT(*) FROM Timbro), (SELECT COUNT(*) FROM Costo), (SELECT COUNT(*) FROM Segretaria);"))
+                Assert.Equal("1|4|1", Sql("SELECT (SELECT COUNT(*) FROM Timbro), (SELECT COUNT(*) FROM Costo), (SELECT COUNT(*) FROM Segretaria);"))
             End Sub)
     End Sub
 
