@@ -90,30 +90,30 @@ Public Class Form1
         ' Hidden so the button does not appear in the printed client area.
         Me.Button1.Visible = False
 
-        Dim spsx, spdx, str, sta As Single
+        Dim spsx, spdx, spso, marso As Single
 
-        Dim mms, mmd As Single
+        Dim marsx, mardx As Single
 
         Dim dataStoricoRow As DatabaseDataSet.StoricoRow
 
 
         Try
 
-            str = SopraTextBox.Text
+            spso = SopraTextBox.Text
             spsx = SinistraTextBox.Text
             spdx = DestraTextBox.Text
 
             ' Margins are in hundredths of an inch, and 1 mm is 3.937 of them. For example, a 10 mm
             ' top margin gives 39.37, which is stored as 39.
-            sta = str * 3.937
-            mms = spsx * 3.937
-            mmd = spdx * 3.937
+            marso = spso * 3.937
+            marsx = spsx * 3.937
+            mardx = spdx * 3.937
 
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
 
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = sta
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = mms
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = mmd
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = marso
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = marsx
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = mardx
 
             ' These bound settings boxes sit in the client area, so they are hidden before
             ' printing.

@@ -55,23 +55,23 @@ Public Class Form2
             ' Any failure in this block is reported with its cause, and the button and the settings
             ' boxes are shown again.
             'conversione radiazzioni
-            Dim spazio2 As Single
+            Dim spaziosopra As Single
             ' Text converts to Single with the current culture; empty or non-numeric text throws here,
             ' and the Catch below reports it.
-            spazio2 = SopraTextBox.Text
+            spaziosopra = SopraTextBox.Text
 
-            Dim spazio3 As Single
-            spazio3 = SinistraTextBox.Text
+            Dim spaziosx As Single
+            spaziosx = SinistraTextBox.Text
 
-            Dim spazio1 As Single
-            spazio1 = DestraTextBox.Text
+            Dim spaziodx As Single
+            spaziodx = DestraTextBox.Text
 
             'conversione pollici
-            spazioaltosopra = spazio2 * 3.937
+            spazioaltosopra = spaziosopra * 3.937
 
-            spazioaltosx = spazio3 * 3.937
+            spazioaltosx = spaziosx * 3.937
 
-            spazioaltodx = spazio1 * 3.937
+            spazioaltodx = spaziodx * 3.937
 
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
 

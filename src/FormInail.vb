@@ -36,7 +36,7 @@ Public Class FormInail
         TextBox10.Text = DateTimePicker1.Value
         DateTimePicker1.Visible = False
 
-        Dim Millimetri_distanza_alto, Millimetri_distanza_lati, Millimetri_distanza_lati_DEstra As Single
+        Dim Distanza_alto, Distanza_sinistra, Distanza_destra As Single
         Dim sopra, sinistra, destra As Single
 
         Try
@@ -47,14 +47,14 @@ Public Class FormInail
 
             ' The factor turns millimetres into hundredths of an inch, the unit of Margins; 10 mm
             ' gives 39.37, stored as 39.
-            Millimetri_distanza_alto = sopra * 3.937
-            Millimetri_distanza_lati = sinistra * 3.937
-            Millimetri_distanza_lati_DEstra = destra * 3.937
+            Distanza_alto = sopra * 3.937
+            Distanza_sinistra = sinistra * 3.937
+            Distanza_destra = destra * 3.937
 
             PrintForm1.PrinterSettings.PrinterName = PrinterTextBox.Text
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = Millimetri_distanza_alto
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = Millimetri_distanza_lati
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = Millimetri_distanza_lati_DEstra
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = Distanza_alto
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = Distanza_sinistra
+            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = Distanza_destra
             PrintForm1.PrinterSettings.Copies = 3
             SopraTextBox.Visible = False
             SinistraTextBox.Visible = False
