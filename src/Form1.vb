@@ -62,11 +62,7 @@ Public Class Form1
         Try
 
 
-            Dim strFirma As String
-
-            strFirma = FirmaTextBox.Text
-
-            Me.PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strFirma)))
+            Me.PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FirmaTextBox.Text)))
 
         Catch ex As Exception
             MsgBox("Impostare un'immagine di firma valida in opzioni")

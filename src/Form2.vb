@@ -28,13 +28,10 @@ Public Class Form2
         TextBox19.Text = FormStorico.IvaTextBox.Text
         TextBox20.Text = FormStorico.PagatoTextBox.Text
 
-        Dim firma As String
-        firma = FormStorico.FirmaTextBox.Text
-
         ' An empty, missing or unreadable signature path is reported and the form loads without the
         ' image. The file is read into memory, so it is not kept open.
         Try
-            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(firma)))
+            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FormStorico.FirmaTextBox.Text)))
         Catch ex As Exception
             MsgBox("Impostare un'immagine di firma valida in opzioni")
         End Try

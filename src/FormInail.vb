@@ -21,8 +21,7 @@ Public Class FormInail
         TextBox18.Text = Today
 
         Try
-            Dim i As String = FirmatTextBox.Text
-            PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(i)))
+            PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FirmatTextBox.Text)))
         Catch ex As Exception
             MsgBox("Impostare un'immagine di firma con timbro in opzioni")
         End Try

@@ -67,8 +67,7 @@ Public Class FormOpzioni
         diagOpen.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         diagOpen.Filter = "Immagine bitmap (*.bmp)|*.bmp|Tutti i file (*.*)|*.*"
         If diagOpen.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String = diagOpen.FileName
-            FirmaTextBox.Text = sFileName
+            FirmaTextBox.Text = diagOpen.FileName
         End If
     End Sub
 
@@ -77,8 +76,7 @@ Public Class FormOpzioni
         diagOpen.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         diagOpen.Filter = "Immagine bitmap (*.bmp)|*.bmp|Tutti i file (*.*)|*.*"
         If diagOpen.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String = diagOpen.FileName
-            FirmatTextBox.Text = sFileName
+            FirmatTextBox.Text = diagOpen.FileName
         End If
     End Sub
 
@@ -99,8 +97,8 @@ Public Class FormOpzioni
             Dim iv As Single
             ' i is the gross amount including 21% VAT: 121 gives fee 100.00 and VAT 21.00. Empty
             ' or non-numeric text makes CSng throw, caught below.
-            iv = CSng(i / 1.21)
-            t = CSng(i - iv)
+            iv = i / 1.21
+            t = i - iv
             ' Groups thousands and shows two decimals, using the current culture.
             TextBox7.Text = Format(iv, "##,##0.00")
             TextBox6.Text = Format(t, "##,##0.00")
@@ -115,9 +113,8 @@ Public Class FormOpzioni
         diagOpen.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         diagOpen.Filter = "Immagine bitmap (*.bmp)|*.bmp|Tutti i file (*.*)|*.*"
         If diagOpen.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String = diagOpen.FileName
             ' FirmaTextBox is bound to Timbro.Firma, so only the file path is stored.
-            FirmaTextBox.Text = sFileName
+            FirmaTextBox.Text = diagOpen.FileName
         End If
     End Sub
 
@@ -126,8 +123,7 @@ Public Class FormOpzioni
         diagOpen.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         diagOpen.Filter = "Immagine bitmap (*.bmp)|*.bmp|Tutti i file (*.*)|*.*"
         If diagOpen.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String = diagOpen.FileName
-            FirmatTextBox.Text = sFileName
+            FirmatTextBox.Text = diagOpen.FileName
         End If
     End Sub
 
