@@ -1,5 +1,4 @@
 Public Class FormMed
-#Region "OBBJ"
     Private Sub FormMed_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TimbroTableAdapter.Fill(Me.DatabaseDataSet.Timbro)
         MDIParent1.ToolStripStatusLabel.Text = "Seleziona il timbro"
@@ -15,7 +14,6 @@ Public Class FormMed
     End Sub
 
 
-#End Region
 
     ''' <summary>
     ''' Only a row-header click opens the receipt form; clicking a cell does nothing.

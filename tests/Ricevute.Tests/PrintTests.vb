@@ -1,4 +1,4 @@
-' Jobs 5, 6, 7 and 9: receipts, expense shares, INAIL certificates and copies printed to the PDF printer.
+' Receipts, expense shares, INAIL certificates and copies printed to the PDF printer.
 Imports System.IO
 Imports System.Reflection
 

@@ -1,7 +1,7 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub StartOpensMainWindowWhoseMenuOpensTheJobs()
+    Public Sub StartOpensMainWindowWhoseMenuOpensItsForms()
         Run(Sub()
                 Dim app As New Ricevute.My.MyApplication()
                 app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
