@@ -70,7 +70,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         ' A fee left stale by an edited tariff is recopied first, as a click on it does.
         If TextBox18.Text = "Click qui" Then TextBox18_Click(sender, e)

@@ -30,7 +30,7 @@ Public Class FormOpzioni
     End Sub
 
   
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Validate pushes the value still being typed in the focused bound box into its row
             ' before EndEdit and Update.
@@ -80,7 +80,7 @@ Public Class FormOpzioni
         End If
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim selectedText As String = CStr(ListBox1.SelectedItem)
         ' SelectedItem is Nothing when no entry is selected, and the stored printer is then kept.
         If selectedText IsNot Nothing Then

@@ -12,7 +12,7 @@ Public Class FormRic
         End
     End Sub
 
-    Private Sub CostoDataGridView_RowHeaderMouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles CostoDataGridView.RowHeaderMouseClick
+    Private Sub CostoDataGridView_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles CostoDataGridView.RowHeaderMouseClick
         ' Exact text match on the bound Ricevuta value: this type opens Form1 and Form3, all
         ' others FormPaz.
         If RicevutaTextBox.Text = "QUOTA INDIVIDUALE RIPARTIZIONE SPESE" Then
